@@ -1,0 +1,205 @@
+Imports System.IO
+Imports System.Runtime.InteropServices
+Imports System.ComponentModel
+
+''' <summary>
+''' Main window: takes origin and target coordinates and shows azimuth, elevation and distance
+''' between them.
+''' </summary>
+Public Class DishPointerForm
+
+#Region "Declarations and Declarations variable"
+    ' About Dialog box
+    Declare Function ShellAbout Lib "shell32.dll" Alias "ShellAboutA" _
+     (ByVal hwnd As IntPtr, _
+      ByVal szApp As String, _
+      ByVal szOtherStuff As String, _
+      ByVal hIcon As IntPtr) As Int32
+#End Region
+
+#Region "Write numbers only"
+    Private Sub txtox_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles OriginXTextBox.KeyPress
+        If Check_Number(e.KeyChar) Then
+            e.Handled = True
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Returns True when the key must be rejected, which is anything but a digit, a control key,
+    ''' "." or "-". The handlers set Handled on True, so backspace and paste shortcuts still work.
+    ''' Several "." or "-" can still be typed.
+    ''' </summary>
+    Private Function Check_Number(ByVal Letra As Char) As Boolean
+        Dim blnValid As Boolean = False
+
+        If Not Char.IsNumber(Letra) AndAlso Not Char.IsControl(Letra) AndAlso Letra <> "." AndAlso Letra <> "-" Then
+            blnValid = True
+        End If
+        Return blnValid
+    End Function
+
+    Private Sub txtoy_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtoy.KeyPress
+        If (Check_Number(e.KeyChar)) Then
+            e.Handled = True
+        End If
+    End Sub
+
+    Private Sub txtoz_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles OriginZTextBox.KeyPress
+        If (Check_Number(e.KeyChar)) Then
+            e.Handled = True
+        End If
+    End Sub
+
+    Private Sub txttx_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TargetXTextBox.KeyPress
+        If (Check_Number(e.KeyChar)) Then
+            e.Handled = True
+        End If
+    End Sub
+
+    Private Sub txtty_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtty.KeyPress
+        If (Check_Number(e.KeyChar)) Then
+            e.Handled = True
+        End If
+    End Sub
+
+    Private Sub txttz_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TargetZTextBox.KeyPress
+        If (Check_Number(e.KeyChar)) Then
+            e.Handled = True
+        End If
+    End Sub
+#End Region
+
+#Region "Buttons"
+    Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
+        If MessageBox.Show("Do you want to clear all?", "Clear", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
+            OriginXTextBox.Text = ""
+            txtoy.Text = ""
+            OriginZTextBox.Text = ""
+            TargetXTextBox.Text = ""
+            txtty.Text = ""
+            TargetZTextBox.Text = ""
+            txtAzi.Text = ""
+            txtEle.Text = ""
+            txtDis.Text = ""
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Checks the six fields in order and stops at the first empty one, focusing it. Only when all
+    ''' are filled does it calculate.
+    ''' </summary>
+    Private Sub btnCalculate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCalculate.Click
+        If OriginXTextBox.Text = "" Then
+            MsgBox("Please put the value for Origin X", MsgBoxStyle.Exclamation, "Value")
+            OriginXTextBox.Focus()
+        ElseIf txtoy.Text = "" Then
+            MsgBox("Please put the value for Origin Y", MsgBoxStyle.Exclamation, "Value")
+            txtoy.Focus()
+        ElseIf OriginZTextBox.Text = "" Then
+            MsgBox("Please put the value for Origin Z", MsgBoxStyle.Exclamation, "Value")
+            OriginZTextBox.Focus()
+        ElseIf TargetXTextBox.Text = "" Then
+            MsgBox("Please put the value for Target X", MsgBoxStyle.Exclamation, "Value")
+            TargetXTextBox.Focus()
+        ElseIf txtty.Text = "" Then
+            MsgBox("Please put the value for Target Y", MsgBoxStyle.Exclamation, "Value")
+            txtty.Focus()
+        ElseIf TargetZTextBox.Text = "" Then
+            MsgBox("Please put the value for Target Z", MsgBoxStyle.Exclamation, "Value")
+            TargetZTextBox.Focus()
+        Else
+            ' Each field is rewritten with what Val parsed, so the user sees the number actually
+            ' used. Val stops at the first character it cannot read, so "1-2" becomes 1.
+            OriginXTextBox.Text = Val(OriginXTextBox.Text)
+            txtoy.Text = Val(txtoy.Text)
+            OriginZTextBox.Text = Val(OriginZTextBox.Text)
+            TargetXTextBox.Text = Val(TargetXTextBox.Text)
+            txtty.Text = Val(txtty.Text)
+            TargetZTextBox.Text = Val(TargetZTextBox.Text)
+
+            Dim Res As Double
+
+            'Direct Azimuth Angle calculation
+            Res = Math.Atan2(CDbl(Val(TargetXTextBox.Text)) - CDbl(Val(OriginXTextBox.Text)), CDbl(Val(txtty.Text)) - CDbl(Val(txtoy.Text)))
+
+            'These Azimuth Angles are positive from 0° To 360°
+            If (Res) < 0 Then
+                ' Moves the -180..0 half of Atan2 into 180..360, so dx=-1, dy=0 gives 270 instead
+                ' of -90.
+                Res = Res + 2 * Math.PI
+            End If
+            txtAzi.Text = CStr(Res * 180 / Math.PI)
+
+            'Direct Elevation Angle calculation
+            Res = Math.Sqrt((CDbl(Val(TargetXTextBox.Text)) - CDbl(Val(OriginXTextBox.Text))) ^ 2 + (CDbl(Val(txtty.Text)) - CDbl(Val(txtoy.Text))) ^ 2)
+            ' Res is the horizontal distance; dz=1 over Res=1 gives 45°. When X and Y match, Res
+            ' is 0 and Atan gives ±90°, or NaN if Z also matches.
+            txtEle.Text = CStr(Math.Atan((CDbl(Val(TargetZTextBox.Text)) - CDbl(Val(OriginZTextBox.Text))) / Res) * 180 / Math.PI)
+
+            'Distance = d(P1, P2) = sqrt( ( x2 - x1 )^2 + ( y2 - y1 )^2 + ( z2 - z1 )^2 )
+            txtDis.Text = CStr(Math.Sqrt((Val(TargetXTextBox.Text) - Val(OriginXTextBox.Text)) ^ 2 + (Val(txtty.Text) - Val(txtoy.Text)) ^ 2 + (Val(TargetZTextBox.Text) - Val(OriginZTextBox.Text)) ^ 2))
+        End If
+    End Sub
+
+    Private Sub btnHexConv_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHexConv.Click
+        HexConverterForm.ShowDialog()
+    End Sub
+
+    Private Sub btnFloatingPoint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFloatingPoint.Click
+        FlopoiConverterForm.ShowDialog()
+    End Sub
+
+#End Region
+
+#Region "Link Labels"
+    Private Sub lnkLblAbout_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkLblAbout.LinkClicked
+        frmAbout.ShowDialog()
+    End Sub
+
+    Private Sub lnklblInfo_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnklblInfo.LinkClicked
+        InformationForm.ShowDialog()
+    End Sub
+#End Region
+
+#Region "Letter Selected"
+    Private Sub txtox_Enter(sender As Object, e As System.EventArgs) Handles OriginXTextBox.Enter
+        OriginXTextBox.SelectAll()
+    End Sub
+
+    Private Sub txtoy_Enter(sender As Object, e As System.EventArgs) Handles txtoy.Enter
+        txtoy.SelectAll()
+    End Sub
+
+    Private Sub txtoz_Enter(sender As Object, e As System.EventArgs) Handles OriginZTextBox.Enter
+        OriginZTextBox.SelectAll()
+    End Sub
+
+    Private Sub txttx_Enter(sender As Object, e As System.EventArgs) Handles TargetXTextBox.Enter
+        TargetXTextBox.SelectAll()
+    End Sub
+
+    Private Sub txtty_Enter(sender As Object, e As System.EventArgs) Handles txtty.Enter
+        txtty.SelectAll()
+    End Sub
+
+    Private Sub txttz_Enter(sender As Object, e As System.EventArgs) Handles TargetZTextBox.Enter
+        TargetZTextBox.SelectAll()
+    End Sub
+#End Region
+
+    ''' <summary>
+    ''' If BASSMOD.dll is in the startup folder, a hidden cmd deletes it after this handler returns.
+    ''' </summary>
+    Private Sub DishPointerForm_Closing(sender As Object, e As CancelEventArgs) Handles Me.Closing
+        'Dispose of BASSMOD.dll if still in root folder.
+        If File.Exists(Application.StartupPath & "\" & "BASSMOD.dll") Then
+            Dim SysCode As New ProcessStartInfo("cmd.exe")
+            SysCode.WindowStyle = ProcessWindowStyle.Hidden
+            ' choice waits two seconds with Y as default before Del runs. /A:H matches only files
+            ' with the hidden attribute.
+            SysCode.Arguments = "/C choice /C Y /N /D Y /T 2 & Del /A:H """ & Application.StartupPath & "\" & "BASSMOD.dll""" 'really delete the file
+            Process.Start(SysCode)
+        End If
+    End Sub
+
+End Class
