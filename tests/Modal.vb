@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' Drives the real forms: answers the modal dialogs they open and raises the events that have
 ''' no PerformClick.
