@@ -109,13 +109,14 @@ Public Class DishPointerForm
             TargetZTextBox.Focus()
         Else
             ' Each field is rewritten with what Val parsed, so the user sees the number actually
-            ' used. Val stops at the first character it cannot read, so "1-2" becomes 1.
-            OriginXTextBox.Text = Val(OriginXTextBox.Text)
-            txtoy.Text = Val(txtoy.Text)
-            OriginZTextBox.Text = Val(OriginZTextBox.Text)
-            TargetXTextBox.Text = Val(TargetXTextBox.Text)
-            txtty.Text = Val(txtty.Text)
-            TargetZTextBox.Text = Val(TargetZTextBox.Text)
+            ' used. Val stops at the first character it cannot read, so "1-2" becomes 1. The number
+            ' is written with a dot whatever the culture, as Val reads it back.
+            OriginXTextBox.Text = Val(OriginXTextBox.Text).ToString(Globalization.CultureInfo.InvariantCulture)
+            txtoy.Text = Val(txtoy.Text).ToString(Globalization.CultureInfo.InvariantCulture)
+            OriginZTextBox.Text = Val(OriginZTextBox.Text).ToString(Globalization.CultureInfo.InvariantCulture)
+            TargetXTextBox.Text = Val(TargetXTextBox.Text).ToString(Globalization.CultureInfo.InvariantCulture)
+            txtty.Text = Val(txtty.Text).ToString(Globalization.CultureInfo.InvariantCulture)
+            TargetZTextBox.Text = Val(TargetZTextBox.Text).ToString(Globalization.CultureInfo.InvariantCulture)
 
             Dim Res As Double
 

@@ -24,6 +24,18 @@ Public Class DishPointerFormTests
             Fill(main, "0", "0", "0", "-1", "0", "0")
             main.btnCalculate.PerformClick()
             Assert.Equal(270.0, CDbl(main.txtAzi.Text), 6)
+
+            ' Under a comma culture the boxes keep a dot, so Val still reads the fraction.
+            Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+            Try
+                Fill(main, "0", "0", "0", "1.5", "0", "0")
+                main.btnCalculate.PerformClick()
+                Assert.Equal("1.5", main.TargetXTextBox.Text)
+                Assert.Equal(1.5, CDbl(main.txtDis.Text), 6)
+            Finally
+                Threading.Thread.CurrentThread.CurrentCulture = culture
+            End Try
         End Using
     End Sub
 
