@@ -13,11 +13,11 @@ Public Class frmBit
         'Mostrar Mensaje
         ttBit.Show("Copiado!", txtAddress, 3, 3)
 
-        Dim Salir As Single = Microsoft.VisualBasic.DateAndTime.Timer
+        Dim Salir As Stopwatch = Stopwatch.StartNew()
 
         ' Pumps messages for about one second, so the tooltip shows and the form stays responsive
         ' before it is hidden.
-        Do While Microsoft.VisualBasic.DateAndTime.Timer < Salir + 1
+        Do While Salir.ElapsedMilliseconds < 1000
             Application.DoEvents()
         Loop
 
