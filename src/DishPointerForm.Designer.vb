@@ -26,10 +26,10 @@ Partial Class DishPointerForm
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(DishPointerForm))
         Me.gboxDish = New System.Windows.Forms.GroupBox()
         Me.TargetZTextBox = New System.Windows.Forms.TextBox()
-        Me.txtty = New System.Windows.Forms.TextBox()
+        Me.TargetYTextBox = New System.Windows.Forms.TextBox()
         Me.TargetXTextBox = New System.Windows.Forms.TextBox()
         Me.OriginZTextBox = New System.Windows.Forms.TextBox()
-        Me.txtoy = New System.Windows.Forms.TextBox()
+        Me.OriginYTextBox = New System.Windows.Forms.TextBox()
         Me.OriginXTextBox = New System.Windows.Forms.TextBox()
         Me.Label6 = New System.Windows.Forms.Label()
         Me.Label5 = New System.Windows.Forms.Label()
@@ -60,10 +60,10 @@ Partial Class DishPointerForm
         'gboxDish
         '
         Me.gboxDish.Controls.Add(Me.TargetZTextBox)
-        Me.gboxDish.Controls.Add(Me.txtty)
+        Me.gboxDish.Controls.Add(Me.TargetYTextBox)
         Me.gboxDish.Controls.Add(Me.TargetXTextBox)
         Me.gboxDish.Controls.Add(Me.OriginZTextBox)
-        Me.gboxDish.Controls.Add(Me.txtoy)
+        Me.gboxDish.Controls.Add(Me.OriginYTextBox)
         Me.gboxDish.Controls.Add(Me.OriginXTextBox)
         Me.gboxDish.Controls.Add(Me.Label6)
         Me.gboxDish.Controls.Add(Me.Label5)
@@ -90,13 +90,13 @@ Partial Class DishPointerForm
         Me.TargetZTextBox.Size = New System.Drawing.Size(100, 22)
         Me.TargetZTextBox.TabIndex = 13
         '
-        'txtty
+        'TargetYTextBox
         '
-        Me.txtty.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.txtty.Location = New System.Drawing.Point(195, 153)
-        Me.txtty.Name = "txtty"
-        Me.txtty.Size = New System.Drawing.Size(100, 22)
-        Me.txtty.TabIndex = 12
+        Me.TargetYTextBox.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.TargetYTextBox.Location = New System.Drawing.Point(195, 153)
+        Me.TargetYTextBox.Name = "TargetYTextBox"
+        Me.TargetYTextBox.Size = New System.Drawing.Size(100, 22)
+        Me.TargetYTextBox.TabIndex = 12
         '
         'TargetXTextBox
         '
@@ -114,13 +114,13 @@ Partial Class DishPointerForm
         Me.OriginZTextBox.Size = New System.Drawing.Size(100, 22)
         Me.OriginZTextBox.TabIndex = 10
         '
-        'txtoy
+        'OriginYTextBox
         '
-        Me.txtoy.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.txtoy.Location = New System.Drawing.Point(195, 70)
-        Me.txtoy.Name = "txtoy"
-        Me.txtoy.Size = New System.Drawing.Size(100, 22)
-        Me.txtoy.TabIndex = 9
+        Me.OriginYTextBox.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.OriginYTextBox.Location = New System.Drawing.Point(195, 70)
+        Me.OriginYTextBox.Name = "OriginYTextBox"
+        Me.OriginYTextBox.Size = New System.Drawing.Size(100, 22)
+        Me.OriginYTextBox.TabIndex = 9
         '
         'OriginXTextBox
         '
@@ -389,10 +389,10 @@ Partial Class DishPointerForm
     End Sub
     Friend WithEvents gboxDish As System.Windows.Forms.GroupBox
     Friend WithEvents TargetZTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents txtty As System.Windows.Forms.TextBox
+    Friend WithEvents TargetYTextBox As System.Windows.Forms.TextBox
     Friend WithEvents TargetXTextBox As System.Windows.Forms.TextBox
     Friend WithEvents OriginZTextBox As System.Windows.Forms.TextBox
-    Friend WithEvents txtoy As System.Windows.Forms.TextBox
+    Friend WithEvents OriginYTextBox As System.Windows.Forms.TextBox
     Friend WithEvents OriginXTextBox As System.Windows.Forms.TextBox
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents Label5 As System.Windows.Forms.Label

@@ -38,7 +38,7 @@ Public Class DishPointerForm
         Return blnValid
     End Function
 
-    Private Sub txtoy_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtoy.KeyPress
+    Private Sub txtoy_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles OriginYTextBox.KeyPress
         If (Check_Number(e.KeyChar)) Then
             e.Handled = True
         End If
@@ -56,7 +56,7 @@ Public Class DishPointerForm
         End If
     End Sub
 
-    Private Sub txtty_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtty.KeyPress
+    Private Sub txtty_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TargetYTextBox.KeyPress
         If (Check_Number(e.KeyChar)) Then
             e.Handled = True
         End If
@@ -73,10 +73,10 @@ Public Class DishPointerForm
     Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
         If MessageBox.Show("Do you want to clear all?", "Clear", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
             OriginXTextBox.Text = ""
-            txtoy.Text = ""
+            OriginYTextBox.Text = ""
             OriginZTextBox.Text = ""
             TargetXTextBox.Text = ""
-            txtty.Text = ""
+            TargetYTextBox.Text = ""
             TargetZTextBox.Text = ""
             txtAzi.Text = ""
             txtEle.Text = ""
@@ -92,18 +92,18 @@ Public Class DishPointerForm
         If OriginXTextBox.Text = "" Then
             MsgBox("Please put the value for Origin X", MsgBoxStyle.Exclamation, "Value")
             OriginXTextBox.Focus()
-        ElseIf txtoy.Text = "" Then
+        ElseIf OriginYTextBox.Text = "" Then
             MsgBox("Please put the value for Origin Y", MsgBoxStyle.Exclamation, "Value")
-            txtoy.Focus()
+            OriginYTextBox.Focus()
         ElseIf OriginZTextBox.Text = "" Then
             MsgBox("Please put the value for Origin Z", MsgBoxStyle.Exclamation, "Value")
             OriginZTextBox.Focus()
         ElseIf TargetXTextBox.Text = "" Then
             MsgBox("Please put the value for Target X", MsgBoxStyle.Exclamation, "Value")
             TargetXTextBox.Focus()
-        ElseIf txtty.Text = "" Then
+        ElseIf TargetYTextBox.Text = "" Then
             MsgBox("Please put the value for Target Y", MsgBoxStyle.Exclamation, "Value")
-            txtty.Focus()
+            TargetYTextBox.Focus()
         ElseIf TargetZTextBox.Text = "" Then
             MsgBox("Please put the value for Target Z", MsgBoxStyle.Exclamation, "Value")
             TargetZTextBox.Focus()
@@ -112,16 +112,16 @@ Public Class DishPointerForm
             ' used. Val stops at the first character it cannot read, so "1-2" becomes 1. The number
             ' is written with a dot whatever the culture, as Val reads it back.
             OriginXTextBox.Text = Val(OriginXTextBox.Text).ToString(Globalization.CultureInfo.InvariantCulture)
-            txtoy.Text = Val(txtoy.Text).ToString(Globalization.CultureInfo.InvariantCulture)
+            OriginYTextBox.Text = Val(OriginYTextBox.Text).ToString(Globalization.CultureInfo.InvariantCulture)
             OriginZTextBox.Text = Val(OriginZTextBox.Text).ToString(Globalization.CultureInfo.InvariantCulture)
             TargetXTextBox.Text = Val(TargetXTextBox.Text).ToString(Globalization.CultureInfo.InvariantCulture)
-            txtty.Text = Val(txtty.Text).ToString(Globalization.CultureInfo.InvariantCulture)
+            TargetYTextBox.Text = Val(TargetYTextBox.Text).ToString(Globalization.CultureInfo.InvariantCulture)
             TargetZTextBox.Text = Val(TargetZTextBox.Text).ToString(Globalization.CultureInfo.InvariantCulture)
 
             Dim Res As Double
 
             'Direct Azimuth Angle calculation
-            Res = Math.Atan2(CDbl(Val(TargetXTextBox.Text)) - CDbl(Val(OriginXTextBox.Text)), CDbl(Val(txtty.Text)) - CDbl(Val(txtoy.Text)))
+            Res = Math.Atan2(CDbl(Val(TargetXTextBox.Text)) - CDbl(Val(OriginXTextBox.Text)), CDbl(Val(TargetYTextBox.Text)) - CDbl(Val(OriginYTextBox.Text)))
 
             'These Azimuth Angles are positive from 0° To 360°
             If (Res) < 0 Then
@@ -132,13 +132,13 @@ Public Class DishPointerForm
             txtAzi.Text = CStr(Res * 180 / Math.PI)
 
             'Direct Elevation Angle calculation
-            Res = Math.Sqrt((CDbl(Val(TargetXTextBox.Text)) - CDbl(Val(OriginXTextBox.Text))) ^ 2 + (CDbl(Val(txtty.Text)) - CDbl(Val(txtoy.Text))) ^ 2)
+            Res = Math.Sqrt((CDbl(Val(TargetXTextBox.Text)) - CDbl(Val(OriginXTextBox.Text))) ^ 2 + (CDbl(Val(TargetYTextBox.Text)) - CDbl(Val(OriginYTextBox.Text))) ^ 2)
             ' Res is the horizontal distance; dz=1 over Res=1 gives 45°. When X and Y match, Res
             ' is 0 and Atan gives ±90°, or NaN if Z also matches.
             txtEle.Text = CStr(Math.Atan((CDbl(Val(TargetZTextBox.Text)) - CDbl(Val(OriginZTextBox.Text))) / Res) * 180 / Math.PI)
 
             'Distance = d(P1, P2) = sqrt( ( x2 - x1 )^2 + ( y2 - y1 )^2 + ( z2 - z1 )^2 )
-            txtDis.Text = CStr(Math.Sqrt((Val(TargetXTextBox.Text) - Val(OriginXTextBox.Text)) ^ 2 + (Val(txtty.Text) - Val(txtoy.Text)) ^ 2 + (Val(TargetZTextBox.Text) - Val(OriginZTextBox.Text)) ^ 2))
+            txtDis.Text = CStr(Math.Sqrt((Val(TargetXTextBox.Text) - Val(OriginXTextBox.Text)) ^ 2 + (Val(TargetYTextBox.Text) - Val(OriginYTextBox.Text)) ^ 2 + (Val(TargetZTextBox.Text) - Val(OriginZTextBox.Text)) ^ 2))
         End If
     End Sub
 
@@ -167,8 +167,8 @@ Public Class DishPointerForm
         OriginXTextBox.SelectAll()
     End Sub
 
-    Private Sub txtoy_Enter(sender As Object, e As System.EventArgs) Handles txtoy.Enter
-        txtoy.SelectAll()
+    Private Sub txtoy_Enter(sender As Object, e As System.EventArgs) Handles OriginYTextBox.Enter
+        OriginYTextBox.SelectAll()
     End Sub
 
     Private Sub txtoz_Enter(sender As Object, e As System.EventArgs) Handles OriginZTextBox.Enter
@@ -179,8 +179,8 @@ Public Class DishPointerForm
         TargetXTextBox.SelectAll()
     End Sub
 
-    Private Sub txtty_Enter(sender As Object, e As System.EventArgs) Handles txtty.Enter
-        txtty.SelectAll()
+    Private Sub txtty_Enter(sender As Object, e As System.EventArgs) Handles TargetYTextBox.Enter
+        TargetYTextBox.SelectAll()
     End Sub
 
     Private Sub txttz_Enter(sender As Object, e As System.EventArgs) Handles TargetZTextBox.Enter

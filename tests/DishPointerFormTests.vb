@@ -1,7 +1,7 @@
 Public Class DishPointerFormTests
 
     Private Shared Function Coordinates(ByVal main As DishPointerForm) As TextBox()
-        Return {main.OriginXTextBox, main.txtoy, main.OriginZTextBox, main.TargetXTextBox, main.txtty, main.TargetZTextBox}
+        Return {main.OriginXTextBox, main.OriginYTextBox, main.OriginZTextBox, main.TargetXTextBox, main.TargetYTextBox, main.TargetZTextBox}
     End Function
 
     Private Shared Sub Fill(ByVal main As DishPointerForm, ByVal ParamArray values() As String)
@@ -47,7 +47,7 @@ Public Class DishPointerFormTests
             Dim message As String = Nothing
             Answer(Sub() main.btnCalculate.PerformClick(), Sub(box) message = Press(box, "OK"))
             Assert.Equal("Please put the value for Target Y", message)
-            Assert.Same(main.txtty, main.ActiveControl)
+            Assert.Same(main.TargetYTextBox, main.ActiveControl)
             Assert.Equal("", main.txtAzi.Text)
         End Using
     End Sub
