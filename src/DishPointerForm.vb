@@ -18,7 +18,7 @@ Public Class DishPointerForm
 #End Region
 
 #Region "Write numbers only"
-    Private Sub txtox_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles OriginXTextBox.KeyPress
+    Private Sub OriginXTextBox_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles OriginXTextBox.KeyPress
         If Check_Number(e.KeyChar) Then
             e.Handled = True
         End If
@@ -38,31 +38,31 @@ Public Class DishPointerForm
         Return blnValid
     End Function
 
-    Private Sub txtoy_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles OriginYTextBox.KeyPress
+    Private Sub OriginYTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles OriginYTextBox.KeyPress
         If (Check_Number(e.KeyChar)) Then
             e.Handled = True
         End If
     End Sub
 
-    Private Sub txtoz_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles OriginZTextBox.KeyPress
+    Private Sub OriginZTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles OriginZTextBox.KeyPress
         If (Check_Number(e.KeyChar)) Then
             e.Handled = True
         End If
     End Sub
 
-    Private Sub txttx_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TargetXTextBox.KeyPress
+    Private Sub TargetXTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TargetXTextBox.KeyPress
         If (Check_Number(e.KeyChar)) Then
             e.Handled = True
         End If
     End Sub
 
-    Private Sub txtty_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TargetYTextBox.KeyPress
+    Private Sub TargetYTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TargetYTextBox.KeyPress
         If (Check_Number(e.KeyChar)) Then
             e.Handled = True
         End If
     End Sub
 
-    Private Sub txttz_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TargetZTextBox.KeyPress
+    Private Sub TargetZTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TargetZTextBox.KeyPress
         If (Check_Number(e.KeyChar)) Then
             e.Handled = True
         End If
@@ -163,27 +163,27 @@ Public Class DishPointerForm
 #End Region
 
 #Region "Letter Selected"
-    Private Sub txtox_Enter(sender As Object, e As System.EventArgs) Handles OriginXTextBox.Enter
+    Private Sub OriginXTextBox_Enter(sender As Object, e As System.EventArgs) Handles OriginXTextBox.Enter
         OriginXTextBox.SelectAll()
     End Sub
 
-    Private Sub txtoy_Enter(sender As Object, e As System.EventArgs) Handles OriginYTextBox.Enter
+    Private Sub OriginYTextBox_Enter(sender As Object, e As System.EventArgs) Handles OriginYTextBox.Enter
         OriginYTextBox.SelectAll()
     End Sub
 
-    Private Sub txtoz_Enter(sender As Object, e As System.EventArgs) Handles OriginZTextBox.Enter
+    Private Sub OriginZTextBox_Enter(sender As Object, e As System.EventArgs) Handles OriginZTextBox.Enter
         OriginZTextBox.SelectAll()
     End Sub
 
-    Private Sub txttx_Enter(sender As Object, e As System.EventArgs) Handles TargetXTextBox.Enter
+    Private Sub TargetXTextBox_Enter(sender As Object, e As System.EventArgs) Handles TargetXTextBox.Enter
         TargetXTextBox.SelectAll()
     End Sub
 
-    Private Sub txtty_Enter(sender As Object, e As System.EventArgs) Handles TargetYTextBox.Enter
+    Private Sub TargetYTextBox_Enter(sender As Object, e As System.EventArgs) Handles TargetYTextBox.Enter
         TargetYTextBox.SelectAll()
     End Sub
 
-    Private Sub txttz_Enter(sender As Object, e As System.EventArgs) Handles TargetZTextBox.Enter
+    Private Sub TargetZTextBox_Enter(sender As Object, e As System.EventArgs) Handles TargetZTextBox.Enter
         TargetZTextBox.SelectAll()
     End Sub
 #End Region
