@@ -30,12 +30,12 @@ Public Class DishPointerForm
     ''' Several "." or "-" can still be typed.
     ''' </summary>
     Private Function Check_Number(ByVal Letra As Char) As Boolean
-        Dim blnValid As Boolean = False
+        Dim blnReject As Boolean = False
 
         If Not Char.IsNumber(Letra) AndAlso Not Char.IsControl(Letra) AndAlso Letra <> "." AndAlso Letra <> "-" Then
-            blnValid = True
+            blnReject = True
         End If
-        Return blnValid
+        Return blnReject
     End Function
 
     Private Sub OriginYTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles OriginYTextBox.KeyPress
