@@ -121,7 +121,7 @@ Public Class DishPointerForm
             Dim Res As Double
 
             'Direct Azimuth Angle calculation
-            Res = Math.Atan2(CDbl(Val(TargetXTextBox.Text)) - CDbl(Val(OriginXTextBox.Text)), CDbl(Val(TargetYTextBox.Text)) - CDbl(Val(OriginYTextBox.Text)))
+            Res = Math.Atan2(Val(TargetXTextBox.Text) - Val(OriginXTextBox.Text), Val(TargetYTextBox.Text) - Val(OriginYTextBox.Text))
 
             'These Azimuth Angles are positive from 0° To 360°
             If (Res) < 0 Then
@@ -132,10 +132,10 @@ Public Class DishPointerForm
             txtAzi.Text = CStr(Res * 180 / Math.PI)
 
             'Direct Elevation Angle calculation
-            Res = Math.Sqrt((CDbl(Val(TargetXTextBox.Text)) - CDbl(Val(OriginXTextBox.Text))) ^ 2 + (CDbl(Val(TargetYTextBox.Text)) - CDbl(Val(OriginYTextBox.Text))) ^ 2)
+            Res = Math.Sqrt((Val(TargetXTextBox.Text) - Val(OriginXTextBox.Text)) ^ 2 + (Val(TargetYTextBox.Text) - Val(OriginYTextBox.Text)) ^ 2)
             ' Res is the horizontal distance; dz=1 over Res=1 gives 45°. When X and Y match, Res
             ' is 0 and Atan gives ±90°, or NaN if Z also matches.
-            txtEle.Text = CStr(Math.Atan((CDbl(Val(TargetZTextBox.Text)) - CDbl(Val(OriginZTextBox.Text))) / Res) * 180 / Math.PI)
+            txtEle.Text = CStr(Math.Atan((Val(TargetZTextBox.Text) - Val(OriginZTextBox.Text)) / Res) * 180 / Math.PI)
 
             'Distance = d(P1, P2) = sqrt( ( x2 - x1 )^2 + ( y2 - y1 )^2 + ( z2 - z1 )^2 )
             txtDis.Text = CStr(Math.Sqrt((Val(TargetXTextBox.Text) - Val(OriginXTextBox.Text)) ^ 2 + (Val(TargetYTextBox.Text) - Val(OriginYTextBox.Text)) ^ 2 + (Val(TargetZTextBox.Text) - Val(OriginZTextBox.Text)) ^ 2))
