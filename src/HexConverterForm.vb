@@ -42,13 +42,13 @@ Public Class HexConverterForm
 
         Try
             Dim sValues As New StringBuilder
-            Dim aStrings() As Byte
+            Dim aBytes() As Byte
             ' Characters outside ASCII come out as "?", byte 3F.
-            aStrings = Encoding.ASCII.GetBytes(sAscii)
-            For Counter As Integer = 0 To aStrings.Length - 1
+            aBytes = Encoding.ASCII.GetBytes(sAscii)
+            For Counter As Integer = 0 To aBytes.Length - 1
                 'You don't need to unicode the x to hex
                 'You can add any character modifier instead of x
-                sValues.Append(aStrings(Counter).ToString("x2"))
+                sValues.Append(aBytes(Counter).ToString("x2"))
                 sValues.Append(" ")
             Next
 
